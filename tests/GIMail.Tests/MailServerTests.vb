@@ -1,0 +1,61 @@
+Imports GI_Mail
+
+Public Class MailServerTests
+
+    Private Shared Function OpenMailServer(ByVal main As 主畫面) As 郵件伺服器
+        main.Item郵件伺服器.PerformClick()
+        Return main.MdiChildren.OfType(Of 郵件伺服器)().Single()
+    End Function
+
+    <Fact>
+    Public Sub TracesALocalNameAndKeepsItAmongTheRecentServers()
+        UI.Run(Sub()
+                   Dim recent As String() = {"one.test", "two.test", "three.test", "four.test", "five.test"}
+                   GI_Mail.My.Settings.TraceRT1 = recent(0) : GI_Mail.My.Settings.TraceRT2 = recent(1) : GI_Mail.My.Settings.TraceRT3 = recent(2)
+                   GI_Mail.My.Settings.TraceRT4 = recent(3) : GI_Mail.My.Settings.TraceRT5 = recent(4)
+                   Dim main As New 主畫面
+                   main.Show()
+                   Dim window As 郵件伺服器 = OpenMailServer(main)
+                   Assert.Equal(recent, window.cboServer.Items.Cast(Of String)().ToArray())
+
+                   window.cboServer.Text = "localhost"
+                   window.btnStart.PerformClick()
+
+                   Dim target As String = Net.Dns.GetHostEntry("localhost").AddressList(0).ToString()
+                   Assert.Equal(target, window.txtIP.Text)
+                   Assert.Equal(window.ListResult.Items.Count & ": " & target, window.ListResult.Items(window.ListResult.Items.Count - 1))
+                   Assert.Equal("1: ", window.ListResult.Items(0).ToString().Substring(0, 3))
+                   Assert.Equal({"localhost", "one.test", "two.test", "three.test", "four.test"}, window.cboServer.Items.Cast(Of String)().ToArray())
+
+                   window.Close()
+                   Assert.Equal("localhost", GI_Mail.My.Settings.TraceRT1)
+                   Assert.Equal("four.test", GI_Mail.My.Settings.TraceRT5)
+                   Assert.Equal("localhost", OpenMailServer(main).cboServer.Items(0))
+
+                   ' A name already listed leaves the list as it is.
+                   window = OpenMailServer(main)
+                   window.cboServer.Text = "localhost"
+                   window.btnStart.PerformClick()
+                   Assert.Equal({"localhost", "one.test", "two.test", "three.test", "four.test"}, window.cboServer.Items.Cast(Of String)().ToArray())
+                   main.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ANameThatDoesNotResolveShowsTheErrorAndLeavesTheButtonReady()
+        UI.Run(Sub()
+                   Dim main As New 主畫面
+                   main.Show()
+                   Dim window As 郵件伺服器 = OpenMailServer(main)
+                   window.cboServer.Text = "bad..name"
+                   Dim shown As List(Of String) = UI.Messages(Sub() window.btnStart.PerformClick())
+                   Assert.Single(shown)
+                   Assert.Contains("bad..name", shown(0))
+                   Assert.True(window.btnStart.Enabled)
+                   Assert.False(window.lblLoading.Visible)
+                   Assert.Empty(window.ListResult.Items)
+                   main.Close()
+               End Sub)
+    End Sub
+
+End Class
