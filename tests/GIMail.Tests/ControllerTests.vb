@@ -18,11 +18,6 @@ Public Class ControllerTests
         Return shown
     End Function
 
-    Private Shared Function Child(Of T As Form)(ByVal main As 主畫面, ByVal item As ToolStripMenuItem) As T
-        item.PerformClick()
-        Return main.MdiChildren.OfType(Of T)().Single()
-    End Function
-
     <Fact>
     Public Sub ConnectsAndSetsWhatTheNextReadShows()
         UI.Run(Sub()
@@ -38,7 +33,7 @@ Public Class ControllerTests
                    Assert.True(GI_Mail.Rs232.IsOpen)
                    Assert.Equal(port, GI_Mail.My.Settings.ComPort)
 
-                   Dim ports As 通訊埠 = Child(Of 通訊埠)(main, main.Item通訊埠)
+                   Dim ports As 通訊埠 = UI.Child(Of 通訊埠)(main, main.Item通訊埠)
                    Assert.Equal({"讀取完成 !!"}, UI.Messages(Sub() ports.btn讀取.PerformClick()))
                    Dim station As Integer = CInt(ports.cboStation.Text) Mod 255 + 1
                    Dim com1 As Integer = (ports.cboCOM1.SelectedIndex + 1) Mod 10
@@ -58,7 +53,7 @@ Public Class ControllerTests
                    Assert.Equal(com2, ports.cboCOM2.SelectedIndex)
 
                    Dim address As String = "192.0.2." & station
-                   Dim ip As 控制器IP = Child(Of 控制器IP)(main, main.ItemIP)
+                   Dim ip As 控制器IP = UI.Child(Of 控制器IP)(main, main.ItemIP)
                    ip.txtIP.Text = address
                    Assert.Equal({"設定完成，請將 '控制器' 重新送電 !!"}, UI.Messages(Sub() ip.btnIP.PerformClick()))
                    Assert.Contains("IP: " & address & vbCrLf, GI_Mail.SendData("isa7186e *p=" & Chr(13), 0, 13, 1000))
@@ -74,8 +69,8 @@ Public Class ControllerTests
                    If GI_Mail.Rs232 IsNot Nothing Then GI_Mail.Rs232.Close()
                    Dim main As New 主畫面
                    main.Show()
-                   Dim ports As 通訊埠 = Child(Of 通訊埠)(main, main.Item通訊埠)
-                   Dim ip As 控制器IP = Child(Of 控制器IP)(main, main.ItemIP)
+                   Dim ports As 通訊埠 = UI.Child(Of 通訊埠)(main, main.Item通訊埠)
+                   Dim ip As 控制器IP = UI.Child(Of 控制器IP)(main, main.ItemIP)
                    Assert.Equal({"站號，沒有資料 !!"}, UI.Messages(Sub() ports.btn站號.PerformClick()))
                    Assert.Equal({"IP 位址，沒有資料 !!"}, UI.Messages(Sub() ip.btnIP.PerformClick()))
 

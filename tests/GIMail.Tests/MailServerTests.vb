@@ -2,11 +2,6 @@ Imports GI_Mail
 
 Public Class MailServerTests
 
-    Private Shared Function OpenMailServer(ByVal main As 主畫面) As 郵件伺服器
-        main.Item郵件伺服器.PerformClick()
-        Return main.MdiChildren.OfType(Of 郵件伺服器)().Single()
-    End Function
-
     <Fact>
     Public Sub TracesALocalNameAndKeepsItAmongTheRecentServers()
         UI.Run(Sub()
@@ -15,7 +10,7 @@ Public Class MailServerTests
                    GI_Mail.My.Settings.TraceRT4 = recent(3) : GI_Mail.My.Settings.TraceRT5 = recent(4)
                    Dim main As New 主畫面
                    main.Show()
-                   Dim window As 郵件伺服器 = OpenMailServer(main)
+                   Dim window As 郵件伺服器 = UI.Child(Of 郵件伺服器)(main, main.Item郵件伺服器)
                    Assert.Equal(recent, window.cboServer.Items.Cast(Of String)().ToArray())
 
                    window.cboServer.Text = "localhost"
@@ -30,10 +25,10 @@ Public Class MailServerTests
                    window.Close()
                    Assert.Equal("localhost", GI_Mail.My.Settings.TraceRT1)
                    Assert.Equal("four.test", GI_Mail.My.Settings.TraceRT5)
-                   Assert.Equal("localhost", OpenMailServer(main).cboServer.Items(0))
+                   window = UI.Child(Of 郵件伺服器)(main, main.Item郵件伺服器)
+                   Assert.Equal("localhost", window.cboServer.Items(0))
 
                    ' A name already listed leaves the list as it is.
-                   window = OpenMailServer(main)
                    window.cboServer.Text = "localhost"
                    window.btnStart.PerformClick()
                    Assert.Equal({"localhost", "one.test", "two.test", "three.test", "four.test"}, window.cboServer.Items.Cast(Of String)().ToArray())
@@ -46,7 +41,7 @@ Public Class MailServerTests
         UI.Run(Sub()
                    Dim main As New 主畫面
                    main.Show()
-                   Dim window As 郵件伺服器 = OpenMailServer(main)
+                   Dim window As 郵件伺服器 = UI.Child(Of 郵件伺服器)(main, main.Item郵件伺服器)
                    window.cboServer.Text = "bad..name"
                    Dim shown As List(Of String) = UI.Messages(Sub() window.btnStart.PerformClick())
                    Assert.Single(shown)

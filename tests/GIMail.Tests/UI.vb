@@ -21,6 +21,12 @@ Module UI
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
+    ''' <summary>Clicks a menu item of the main window and returns the child window it shows.</summary>
+    Function Child(Of T As Form)(ByVal main As Form, ByVal item As ToolStripMenuItem) As T
+        item.PerformClick()
+        Return main.MdiChildren.OfType(Of T)().Single()
+    End Function
+
     ''' <summary>Modal windows already answered, kept across nested calls.</summary>
     Private ReadOnly answered As New List(Of Form)
 
