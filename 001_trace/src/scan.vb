@@ -12,15 +12,15 @@ Public Class scan
         Dim ping_ As New Icmp(System.Net.Dns.GetHostEntry(target).AddressList(0))
         Dim data As PingRequestInformation
         Dim targets As String = System.Net.Dns.GetHostEntry(target).AddressList(0).ToString
-        port = 1
+        port = 0
         count = 1
         While end_ = False And timeout = False
             Try
-                ' Raised before sending, so the first value used is 2.
+                ' Raised before sending, so the first value used is 1.
                 port += 1
                 data = ping_.Ping(5000, port)
-                ' At value 2 the ping is sent twice and only the second reply is kept.
-                If port = 2 Then
+                ' At value 1 the ping is sent twice and only the second reply is kept.
+                If port = 1 Then
                     data = ping_.Ping(5000, port)
                 End If
                 ' A maximum duration counts as a failure and adds no entry.

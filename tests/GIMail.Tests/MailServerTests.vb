@@ -13,8 +13,18 @@ Public Class MailServerTests
                    Dim window As 郵件伺服器 = UI.Child(Of 郵件伺服器)(main, main.Item郵件伺服器)
                    Assert.Equal(recent, window.cboServer.Items.Cast(Of String)().ToArray())
 
+                   ' The echo requests that the trace sends to this machine are seen here too.
+                   Dim listener As New Net.Sockets.Socket(Net.Sockets.AddressFamily.InterNetwork, Net.Sockets.SocketType.Raw, Net.Sockets.ProtocolType.Icmp)
+                   listener.Bind(New Net.IPEndPoint(Net.IPAddress.Loopback, 0))
                    window.cboServer.Text = "localhost"
                    window.btnStart.PerformClick()
+                   Dim packet As Byte() = New Byte(1023) {}
+                   listener.ReceiveTimeout = 1000
+                   Do
+                       listener.Receive(packet)
+                   Loop Until packet((packet(0) And &HF) * 4) = 8
+                   listener.Close()
+                   Assert.Equal(1, packet(8)) ' the first probe's time-to-live: the first hop
 
                    Dim target As String = Net.Dns.GetHostEntry("localhost").AddressList(0).ToString()
                    Assert.Equal(target, window.txtIP.Text)
