@@ -12,10 +12,12 @@ Public Class 主畫面
     End Sub
     Private Sub 主畫面_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
-        My.Settings.Main_FormX = Me.Location.X
-        My.Settings.Main_FormY = Me.Location.Y
-        My.Settings.Main_FormWidth = Me.Width
-        My.Settings.Main_FormHeight = Me.Height
+        ' Minimized or maximized, the window's normal bounds are kept, so the next start shows it.
+        Dim normal As System.Drawing.Rectangle = If(Me.WindowState = FormWindowState.Normal, Me.Bounds, Me.RestoreBounds)
+        My.Settings.Main_FormX = normal.X
+        My.Settings.Main_FormY = normal.Y
+        My.Settings.Main_FormWidth = normal.Width
+        My.Settings.Main_FormHeight = normal.Height
         My.Settings.Save()
         e.Cancel = False
 
