@@ -6,22 +6,22 @@ Public Class scan
         Dim retorno As New ArrayList
         Dim end_ As Boolean = False
         Dim count As Integer
-        Dim port As Integer = 1
+        Dim ttl As Integer = 1
         Dim timeout As Boolean = False
         Dim error_ As Integer = 0
         Dim ping_ As New Icmp(System.Net.Dns.GetHostEntry(target).AddressList(0))
         Dim data As PingRequestInformation
-        Dim targets As String = System.Net.Dns.GetHostEntry(target).AddressList(0).ToString
-        port = 0
+        Dim targetIP As String = System.Net.Dns.GetHostEntry(target).AddressList(0).ToString
+        ttl = 0
         count = 1
         While end_ = False And timeout = False
             Try
                 ' Raised before sending, so the first value used is 1.
-                port += 1
-                data = ping_.Ping(5000, port)
+                ttl += 1
+                data = ping_.Ping(5000, ttl)
                 ' At value 1 the ping is sent twice and only the second reply is kept.
-                If port = 1 Then
-                    data = ping_.Ping(5000, port)
+                If ttl = 1 Then
+                    data = ping_.Ping(5000, ttl)
                 End If
                 ' A maximum duration counts as a failure and adds no entry.
                 If data.duration.Equals(TimeSpan.MaxValue) Then
@@ -33,13 +33,13 @@ Public Class scan
                 Catch
                 End Try
 
-                retorno.Add(haveip.ToString)
+                retorno.Add(haveip)
                 error_ = 0
                 count += 1
-                If data.IPEndPoint = targets Then
+                If data.IPEndPoint = targetIP Then
                     end_ = True
                 End If
-                If port >= 5000 Then
+                If ttl >= 5000 Then
                     timeout = True
                 End If
             Catch
