@@ -26,7 +26,7 @@ Public Class 控制器IP
                 Exit Sub
             End If
 
-            str1 = "isa7186e *i=" & Trim(txtIP.Text) & Chr(13)
+            str1 = "isa7186e *i=" & Trim(txtIP.Text) & vbCr
 
             str_Res = SendData(str1, 0, str1.Length, 1000)
 

@@ -49,7 +49,7 @@ Public Class 通訊埠
             cboCOM2.Text = ""
 
             ' The carriage return ends the command for the controller.
-            str1 = "isa7186e *p=" & Chr(13)
+            str1 = "isa7186e *p=" & vbCr
 
             str_Res = SendData(str1, 0, str1.Length, 1000)
 
@@ -156,7 +156,7 @@ Public Class 通訊埠
                 Exit Sub
             End If
 
-            str1 = "isa7186e *s=" & Trim(cboStation.Text) & Chr(13)
+            str1 = "isa7186e *s=" & Trim(cboStation.Text) & vbCr
 
             str_Res = SendData(str1, 0, str1.Length, 1000)
 
@@ -205,7 +205,7 @@ Public Class 通訊埠
             ' The selected index, not the baud text, is sent as the rate code, so the item order
             ' in cboCOM1 (1200 first, 115200 at index 7, then 300 and 600) must match the
             ' controller's code table. Reordering or inserting items changes what gets written.
-            str1 = "isa7186e *b=" & cboCOM1.SelectedIndex & Chr(13)
+            str1 = "isa7186e *b=" & cboCOM1.SelectedIndex & vbCr
 
             str_Res = SendData(str1, 0, str1.Length, 500)
 
@@ -254,7 +254,7 @@ Public Class 通訊埠
             ' The index is appended after a literal "2", so choosing 9600 (index 3) sends
             ' "isa7186e *x=23" plus a carriage return. cboCOM2's item order is part of the
             ' protocol.
-            str1 = "isa7186e *x=2" & cboCOM2.SelectedIndex & Chr(13)
+            str1 = "isa7186e *x=2" & cboCOM2.SelectedIndex & vbCr
 
             str_Res = SendData(str1, 0, str1.Length, 500)
 
