@@ -1,6 +1,6 @@
 Public Class 通訊埠
 
-    Private Sub 站號_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 通訊埠_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
 
         ' Station numbers 1 to 255 are offered.
