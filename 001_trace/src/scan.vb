@@ -6,7 +6,7 @@ Public Class scan
         Dim retorno As New ArrayList
         Dim end_ As Boolean = False
         Dim count As Integer
-        Dim ttl As Integer = 1
+        Dim ttl As Integer = 0
         Dim timeout As Boolean = False
         Dim error_ As Integer = 0
         Dim ping_ As New Icmp(System.Net.Dns.GetHostEntry(target).AddressList(0))
